@@ -1,0 +1,4 @@
+Partial Public Class Articals
+    Inherits Global.System.Web.UI.Page
+
+End Class

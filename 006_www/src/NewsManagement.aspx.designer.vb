@@ -1,0 +1,4 @@
+Partial Public Class News
+    Inherits System.Web.UI.Page
+
+End Class
