@@ -12,8 +12,8 @@ Public Class SiteFixture
 
     Public Sub New()
         If Answers() Then Return
-        Dim root = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
-        Dim info As New ProcessStartInfo("setsid", "bash " & Path.Combine(root, "start.sh")) With {.UseShellExecute = False}
+        Dim root = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
+        Dim info As New ProcessStartInfo("bash", Path.Combine(root, "start.sh")) With {.UseShellExecute = False}
         info.EnvironmentVariables("RUN_DIR") = "/tmp/www-site-tests"
         started = Process.Start(info)
         Dim until = Date.Now.AddSeconds(60)
@@ -35,9 +35,9 @@ Public Class SiteFixture
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If started Is Nothing Then Return
-        ' setsid made start.sh a group leader: stop the whole group.
-        Process.Start("kill", "-TERM -" & started.Id).WaitForExit()
+        If started Is Nothing OrElse started.HasExited Then Return
+        ' start.sh stops its servers when it ends.
+        Process.Start("kill", "-TERM " & started.Id.ToString).WaitForExit()
         started.WaitForExit(10000)
     End Sub
 End Class
