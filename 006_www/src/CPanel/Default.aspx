@@ -20,6 +20,7 @@
         <li><a href="../cm.aspx">cm</a></li>
         <li><a href="../TestUCTest.aspx">TestUCTest</a></li>
         <li><a href="../TestUCLinksByLinkCategoryID.aspx">TestUCLinksByLinkCategoryID</a></li>
+        <li><a href="../UserControls/Show.aspx?lang=fa&amp;news=سرویس خبری فارسی&amp;articals=سرویس مقالات فارسی">Content user controls</a></li>
     </ul>
     </form>
 </body>
