@@ -724,11 +724,11 @@ Public Class Links
     End Sub
 
     ''' <summary>
-    ''' For example, an ID of 42 gives "Picture.aspx?linkid=42".
+    ''' For example, an ID of 42 gives "../Picture.aspx?linkid=42", the root's Picture.aspx seen from CPanel/.
     ''' </summary>
     Public Function CreateURL(ByVal ID As Int64) As String
         'Create Link URL
-        Return "Picture.aspx?linkid=" + ID.ToString
+        Return "../Picture.aspx?linkid=" + ID.ToString
     End Function
 
 #End Region

@@ -139,6 +139,14 @@ Public Class LinksBLL
     Public Function LinksByLinkID(ByVal LinkID As Long) As LinksDAL.LinksDataTable
         Return Lookup(Function() LinksAdapter.RetrieveLinksByLinkID(LinkID))
     End Function
+    <System.ComponentModel.DataObjectMethod(System.ComponentModel.DataObjectMethodType.Select, False)> _
+    Public Function LinksByLinkCategoryID(ByVal LinkCategoryID As Long?) As LinksDAL.LinksDataTable
+        Return Lookup(Function() LinksAdapter.RetrieveLinksByLinkCategoryID(LinkCategoryID))
+    End Function
+    <System.ComponentModel.DataObjectMethod(System.ComponentModel.DataObjectMethodType.Select, False)> _
+    Public Function LinksByServiceName(ByVal ServiceName As String) As LinksDAL.LinksDataTable
+        Return Lookup(Function() LinksAdapter.RetrieveLinksByServiceName(ServiceName))
+    End Function
     ''' <summary>
     ''' Link titles must be unique within their group; a clash gives -2 before anything is written.
     ''' </summary>

@@ -5,10 +5,10 @@ Partial Public Class LinksByLinkCategoryIDUserControl
 
     ''' <summary>
     ''' Builds the address of the picture page for one link, for example LinkID 42 gives
-    ''' "picture.aspx?LinkID=42".
+    ''' "../Picture.aspx?LinkID=42", relative to this control's folder.
     ''' </summary>
     Function ShowPic(ByVal LinkID As Long) As String
-        Return "picture.aspx?LinkID=" & LinkID.ToString
+        Return "../Picture.aspx?LinkID=" & LinkID.ToString
     End Function
 
     ''' <summary>
@@ -210,6 +210,8 @@ Partial Public Class LinksByLinkCategoryIDUserControl
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Not (Page.IsPostBack) Then
             PageLiteral.Text = Me.GetGlobalResourceObject(Languge, "LinkPageDirection")
+            ' Binds the rows now; the grid would otherwise bind only after this, and the loops find none.
+            LinksGridView1.DataBind()
             ' "off" keeps the LinkButton, which posts back and raises ShowLink. Any other value
             ' keeps the Hyperlink, which opens the link directly.
             If Target.ToLower = "off" Then

@@ -4,9 +4,9 @@ Partial Public Class LinksWebUserControl
     Public Linkclass As New LinksBLL
 
     Function ShowPic(ByVal LinkID As Long) As String
-        ' For LinkID 42 this returns "../picture.aspx?LinkID=42", which is relative to the parent
+        ' For LinkID 42 this returns "../Picture.aspx?LinkID=42", which is relative to the parent
         ' folder.
-        Return "../picture.aspx?LinkID=" + LinkID.ToString
+        Return "../Picture.aspx?LinkID=" + LinkID.ToString
     End Function
 
     Function GetClassLine() As String
@@ -268,6 +268,8 @@ Partial Public Class LinksWebUserControl
         ' Resource text and row visibility are set only on the first request, not on postbacks.
         If Not Page.IsPostBack Then
             PageLiteral.Text = CStr(GetGlobalResourceObject(Me.Languge, "LinkPageDirection"))
+            ' Binds the rows now; the grid would otherwise bind only after this, and the loops find none.
+            LinksGridView1.DataBind()
 
 
 

@@ -1,7 +1,7 @@
 Public Class TestUCTest
     Inherits System.Web.UI.Page
 
-    Protected WithEvents LinksWebUserControl1 As Global.www.LinksWebUserControl
+    Protected WithEvents LinksWebUserControl1 As Global.www.LinkUserControl
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
