@@ -194,8 +194,8 @@ Partial Public Class LinksByLinkCategoryIDUserControl
     End Property
     Public Property Languge As String
         Get
-            ' This builds the global resource class name, for example "en" gives "Resource_EN".
-            Return "Resource_" & LanguageHiddenField.Value.ToUpper
+            ' This builds the global resource class name, for example "en" gives "Content_en".
+            Return "Content_" & LanguageHiddenField.Value
         End Get
         Set(ByVal value As String)
             LanguageHiddenField.Value = value

@@ -243,11 +243,11 @@ Public Class LinkUserControl
         End Set
     End Property
     ''' <summary>
-    ''' Names the global resource class, e.g. "en" gives "Resource_EN".
+    ''' Names the global resource class, e.g. "en" gives "Content_en".
     ''' </summary>
     Public Property Languge() As String
         Get
-            Return "Resource_" + LanguageHiddenField.Value.ToUpper
+            Return "Content_" + LanguageHiddenField.Value
         End Get
         Set(ByVal value As String)
             LanguageHiddenField.Value = value

@@ -245,8 +245,8 @@ Partial Public Class LinksWebUserControl
     Public Property Languge() As String
 
         Get
-            ' Builds the global resource class name. For example, "en" gives "Resource_EN".
-            Return "Resource_" + LanguageHiddenField.Value.ToUpper
+            ' Builds the global resource class name. For example, "en" gives "Content_en".
+            Return "Content_" + LanguageHiddenField.Value
 
         End Get
         Set(ByVal value As String)
