@@ -36,7 +36,7 @@ Public Class Database
         If Not isNew Then Return
         For Each batch In Regex.Split(File.ReadAllText(schemaFile), "^\s*GO\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
             If batch.Trim = "" Then Continue For
-            Using command As New SqliteCommand(CreateTable(batch), connection)
+            Using command As New SqliteCommand(Translate(CreateTable(batch)), connection)
                 command.ExecuteNonQuery()
             End Using
         Next

@@ -121,3 +121,7 @@ CREATE TABLE [dbo].[GARREBEX_Links] (
     [ThumbImageType] varchar(50) NULL
 )
 GO
+
+-- The one link service: no page adds link services, and Links.aspx and the link controls list this one.
+INSERT INTO [dbo].[GARREBEX_LinkServices] ([ServiceName], [OwnerSignature], [CustomOrder], [Status]) VALUES (N'پیوندها', 'links', 0, 1)
+GO
