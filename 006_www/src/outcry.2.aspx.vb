@@ -52,9 +52,9 @@ Partial Public Class outcry
     Public Function CategoryStatus(ByVal Stutus As Boolean) As String
         Select Case Stutus
             Case True
-                Return "~/cpanel/Images/Unlock.jpg"
+                Return "~/CPanel/Images/Unlock.jpg"
             Case False
-                Return "~/cpanel/Images/Lock.jpg"
+                Return "~/CPanel/Images/Lock.jpg"
         End Select
         Return Nothing
     End Function
