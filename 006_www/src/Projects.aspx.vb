@@ -53,9 +53,9 @@ Partial Public Class Projects
     End Function
     Public Function CategoryStatus(ByVal Stutus As Boolean) As String
         If Stutus = True Then
-            Return "~/cpanel/Images/Unlock.jpg"
+            Return "~/CPanel/Images/Unlock.jpg"
         ElseIf Stutus = False Then
-            Return "~/cpanel/Images/Lock.jpg"
+            Return "~/CPanel/Images/Lock.jpg"
         End If
         Return Nothing
     End Function
