@@ -86,11 +86,11 @@ Partial Public Class Articals
 
             Case True
 
-                Return "~/cpanel/Images/Unlock.jpg"
+                Return "~/CPanel/Images/Unlock.jpg"
 
             Case False
 
-                Return "~/cpanel/Images/Lock.jpg"
+                Return "~/CPanel/Images/Lock.jpg"
 
         End Select
 
