@@ -1,10 +1,8 @@
-Imports System.Globalization
-
 ''' <summary>
-''' The members and handlers of the News page that Page_Load, ResetForm and ButtonRegister_Click
-''' call and the markup wires: the tree and lists, then the page's views in their order (0 groups,
-''' 1 items, 2 attachments, 3 an item's details, 4 archived items, 5 search). Every read and write
-''' goes through ContentBLL; its result codes are shown by ShowResult.
+''' The members and handlers of the News page that Page_Load, ResetForm and
+''' ButtonRegister_Click call and the markup wires: the tree and lists, then the page's views in
+''' their order (0 groups, 1 items, 2 attachments, 3 an item's details, 4 archived items, 5 search).
+''' Every read and write goes through ContentBLL; what the content pages share is in ContentPanel.
 ''' </summary>
 Partial Public Class News
     Inherits System.Web.UI.Page
@@ -22,38 +20,10 @@ Partial Public Class News
 #Region "Tree and lists"
 
     ''' <summary>
-    ''' Fills TreeViewNews with the page's services and, below each, its groups and their child
-    ''' groups. A service opens the groups view with that service chosen (treeclick), a group opens
-    ''' the items view on that group (groupid, serviceid). Cleared first, as it runs several times
-    ''' a request.
+    ''' Fills TreeViewNews with the page's services and their groups, linking to its views.
     ''' </summary>
     Public Sub TreeView()
-        TreeViewNews.Nodes.Clear()
-        Dim bll As New ContentBLL()
-        Dim Services As Content.ContentServicesDataTable = bll.ContentServicesByServiceOwnerSignature(OwnerSignature)
-        For Each Service As Content.ContentServicesRow In Services.Rows
-            Dim ServiceNode As New TreeNode(Service.Title)
-            ServiceNode.NavigateUrl = "News.aspx?id=0&treeclick=" & Service.ContentServiceID & "&ownersignature=" & OwnerSignature
-            TreeViewNews.Nodes.Add(ServiceNode)
-            Dim Groups As Content.ContentCategoriesDataTable = bll.ContentCategoryByContentServiceID(Service.ContentServiceID)
-            For Each Group As Content.ContentCategoriesRow In Groups.Rows
-                ' A group without a parent reads back ParentID 0.
-                If Group.ParentID = 0 Then
-                    Call TreeGroup(ServiceNode, Group)
-                End If
-            Next
-        Next
-    End Sub
-
-    Private Sub TreeGroup(ByVal ParentNode As TreeNode, ByVal Group As Content.ContentCategoriesRow)
-        Dim GroupNode As New TreeNode(Group.Title)
-        GroupNode.NavigateUrl = "News.aspx?id=1&groupid=" & Group.ContentCategoryID & "&serviceid=" & Group.ContentServiceID & "&ownersignature=" & OwnerSignature
-        ParentNode.ChildNodes.Add(GroupNode)
-        Dim bll As New ContentBLL()
-        Dim Children As Content.ContentCategoriesDataTable = bll.ContentCategoryByParentID(Group.ContentCategoryID)
-        For Each Child As Content.ContentCategoriesRow In Children.Rows
-            Call TreeGroup(GroupNode, Child)
-        Next
+        FillTree(TreeViewNews, "News.aspx", OwnerSignature)
     End Sub
 
     ''' <summary>
@@ -243,7 +213,7 @@ Partial Public Class News
         ElseIf e.CommandName = "AttachNews" Then
             Response.Redirect("News.aspx?id=2&attachtoid=" & e.CommandArgument)
         Else
-            ShowResult(NewsCommand(e), LabelSuccessNews, LabelFaildNews)
+            ShowResult(ContentCommand(e), LabelSuccessNews, LabelFaildNews)
             GridViewNews.DataBind()
             Call NewsSellectTable()
         End If
@@ -258,7 +228,7 @@ Partial Public Class News
     End Sub
 
     Protected Sub LinkButtonDelAll_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LinkButtonDelAll.Click
-        DeleteChecked(GridViewNews, AddressOf DeleteNews, LabelSuccessNews, LabelFaildNews)
+        DeleteChecked(GridViewNews, AddressOf DeleteContent, LabelSuccessNews, LabelFaildNews)
         GridViewNews.DataBind()
         Call NewsSellectTable()
     End Sub
@@ -300,36 +270,6 @@ Partial Public Class News
         ButtonRegistenNews.Text = "  ثبت  "
         LinkButtonDeleteMainPic.Visible = False
     End Sub
-
-    ''' <summary>
-    ''' Runs the item commands that the item grids share on the item in the command argument:
-    ''' DeleteNews, and StatusNews and ArchiveNews, which switch the stored flag. Returns ContentBLL's
-    ''' result code, or 0 for another command.
-    ''' </summary>
-    Private Function NewsCommand(ByVal e As GridViewCommandEventArgs) As Integer
-        Dim bll As New ContentBLL()
-        Dim ContentID As Long = e.CommandArgument
-        Select Case e.CommandName
-            Case "DeleteNews"
-                Return DeleteNews(ContentID)
-            Case "StatusNews"
-                Dim dRow As Content.ContentsRow = bll.ContentsByContentID(ContentID).Rows(0)
-                Return bll.UpdateContentsStatus(ContentID, Not dRow.Status)
-            Case "ArchiveNews"
-                Dim dRow As Content.ContentsRow = bll.ContentsByContentID(ContentID).Rows(0)
-                Return bll.UpdateArchive(Not dRow.Archived, ContentID)
-        End Select
-        Return 0
-    End Function
-
-    ''' <summary>
-    ''' Deletes an item with its attachments and returns the result code of the item's delete.
-    ''' </summary>
-    Private Function DeleteNews(ByVal ContentID As Long) As Integer
-        Dim bll As New ContentBLL()
-        bll.DeleteAttachmentByContentID(ContentID)
-        Return bll.DeleteContentByContentID(ContentID)
-    End Function
 
 #End Region
 
@@ -382,7 +322,7 @@ Partial Public Class News
             HiddenFieldPageModeAttach.Value = "Update"
             ButtonRegisterAttach.Text = "به روز رسانی"
         Else
-            ShowResult(AttachCommand(e), LabelSuccessAttach, LabelFaildAttach)
+            ShowResult(AttachCommand(e, Session("UserID")), LabelSuccessAttach, LabelFaildAttach)
             GridViewAttachments.DataBind()
             Call AttachTable()
         End If
@@ -404,7 +344,7 @@ Partial Public Class News
     End Sub
 
     Protected Sub GridViewAttachmentsNewsDetails_RowCommand(ByVal sender As Object, ByVal e As GridViewCommandEventArgs) Handles GridViewAttachmentsNewsDetails.RowCommand
-        ShowResult(AttachCommand(e), LabelSuccessNewsDetail, LabelFaildNewsDetail)
+        ShowResult(AttachCommand(e, Session("UserID")), LabelSuccessNewsDetail, LabelFaildNewsDetail)
         GridViewAttachmentsNewsDetails.DataBind()
     End Sub
 
@@ -418,30 +358,12 @@ Partial Public Class News
         ButtonRegisterAttach.Text = "  ثبت  "
     End Sub
 
-    ''' <summary>
-    ''' Runs the attachment commands that the attachment grids share on the attachment in the
-    ''' command argument: DeleteAttach, and DefaultAttach, which makes it its item's default (main
-    ''' picture). Returns ContentBLL's result code, or 0 for another command.
-    ''' </summary>
-    Private Function AttachCommand(ByVal e As GridViewCommandEventArgs) As Integer
-        Dim bll As New ContentBLL()
-        Select Case e.CommandName
-            Case "DeleteAttach"
-                Return bll.DeleteAttachmentByContentAttachmentID(e.CommandArgument)
-            Case "DefaultAttach"
-                Dim dta As Content.ContentAttachmentsDataTable = bll.ContentAttachmentsByContentAttachmentID(e.CommandArgument)
-                Dim dRow As Content.ContentAttachmentsRow = dta.Rows(0)
-                Return bll.UpdateAttachment(dRow.ContentAttachmentID, dRow.Title, dRow.Description, dRow.ContentID, Nothing, dRow.VisitCounter, Session("UserID"), dRow.CustomOrder, dRow.Status, True)
-        End Select
-        Return 0
-    End Function
-
 #End Region
 
 #Region "Archived items (view 4) and search (view 5)"
 
     Protected Sub GridViewNewsArchive_RowCommand(ByVal sender As Object, ByVal e As GridViewCommandEventArgs) Handles GridViewNewsArchive.RowCommand
-        ShowResult(NewsCommand(e), LabelSuccessArchive, LabelFaildArchive)
+        ShowResult(ContentCommand(e), LabelSuccessArchive, LabelFaildArchive)
         GridViewNewsArchive.DataBind()
         Call SellectAllButtons()
     End Sub
@@ -455,7 +377,7 @@ Partial Public Class News
     End Sub
 
     Protected Sub LinkButtonSelectedDelete0_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LinkButtonSelectedDelete0.Click
-        DeleteChecked(GridViewNewsArchive, AddressOf DeleteNews, LabelSuccessArchive, LabelFaildArchive)
+        DeleteChecked(GridViewNewsArchive, AddressOf DeleteContent, LabelSuccessArchive, LabelFaildArchive)
         GridViewNewsArchive.DataBind()
         Call SellectAllButtons()
     End Sub
@@ -494,102 +416,9 @@ Partial Public Class News
     End Sub
 
     Protected Sub GridViewNewsArchive0_RowCommand(ByVal sender As Object, ByVal e As GridViewCommandEventArgs) Handles GridViewNewsArchive0.RowCommand
-        ShowResult(NewsCommand(e), LabelSuccessSearch, LabelFaildSearch)
+        ShowResult(ContentCommand(e), LabelSuccessSearch, LabelFaildSearch)
         GridViewNewsArchive0.DataBind()
         GroupNameTable1.Visible = GridViewNewsArchive0.Rows.Count <> 0
-    End Sub
-
-    ''' <summary>
-    ''' Keeps a Persian date of the search form in a hidden field as a sortable date, moved on by
-    ''' Days days less a second (1 makes it the end of its day).
-    ''' </summary>
-    Private Shared Sub SearchDates(ByVal Field As HiddenField, ByVal Day As TextBox, ByVal Month As DropDownList, ByVal Year As TextBox, ByVal Days As Integer)
-        Dim Value As Date = PersianDate(Day.Text, Month.SelectedValue, Year.Text).Value
-        Field.Value = Value.AddDays(Days).AddSeconds(-Days).ToString("s")
-    End Sub
-
-#End Region
-
-#Region "Shared helpers"
-
-    ''' <summary>
-    ''' Shows the label for a ContentBLL result code: 1 Success, -2 Duplicate (where given), any
-    ''' other Failed.
-    ''' </summary>
-    Private Shared Sub ShowResult(ByVal Result As Integer, ByVal Success As Label, ByVal Failed As Label, Optional ByVal Duplicate As Label = Nothing)
-        If Result = 1 Then
-            Success.Visible = True
-        ElseIf Result = -2 And Duplicate IsNot Nothing Then
-            Duplicate.Visible = True
-        Else
-            Failed.Visible = True
-        End If
-    End Sub
-
-    ''' <summary>
-    ''' Checks or clears the CheckBoxSelect box of every row of a grid.
-    ''' </summary>
-    Private Shared Sub CheckRows(ByVal Grid As GridView, ByVal Checked As Boolean)
-        For Each Row As GridViewRow In Grid.Rows
-            CType(Row.FindControl("CheckBoxSelect"), CheckBox).Checked = Checked
-        Next
-    End Sub
-
-    ''' <summary>
-    ''' Deletes, through Delete, the ID (HiddenFieldID) of every row whose CheckBoxSelect box is
-    ''' checked. Shows Success when each delete gave 1 and Failed when one did not; with nothing
-    ''' checked neither.
-    ''' </summary>
-    Private Shared Sub DeleteChecked(ByVal Grid As GridView, ByVal Delete As Func(Of Long, Integer), ByVal Success As Label, ByVal Failed As Label)
-        Dim Selected, Deleted As Integer
-        For Each Row As GridViewRow In Grid.Rows
-            If CType(Row.FindControl("CheckBoxSelect"), CheckBox).Checked Then
-                Selected += 1
-                If Delete(CType(Row.FindControl("HiddenFieldID"), HiddenField).Value) = 1 Then
-                    Deleted += 1
-                End If
-            End If
-        Next
-        Success.Visible = Selected <> 0 And Selected = Deleted
-        Failed.Visible = Selected <> Deleted
-    End Sub
-
-    ''' <summary>
-    ''' Whether an upload's file name ends as a picture does (.jpg, .jpeg, .gif, .png, .bmp).
-    ''' </summary>
-    Private Shared Function IsImage(ByVal Upload As FileUpload) As Boolean
-        Select Case IO.Path.GetExtension(Upload.FileName).ToLower()
-            Case ".jpg", ".jpeg", ".gif", ".png", ".bmp"
-                Return True
-        End Select
-        Return False
-    End Function
-
-    ''' <summary>
-    ''' A Persian day, month and year as a date (1, 1, 1403 gives 20 March 2024); Nothing when the
-    ''' day or the year is blank. A day that the month lacks, or text that is no number, throws.
-    ''' </summary>
-    Private Shared Function PersianDate(ByVal Day As String, ByVal Month As String, ByVal Year As String) As Date?
-        If Day = "" Or Year = "" Then
-            Return Nothing
-        End If
-        Return New PersianCalendar().ToDateTime(Year, Month, Day, 0, 0, 0, 0)
-    End Function
-
-    ''' <summary>
-    ''' Shows a date in a Persian day, month and year input; Nothing clears them.
-    ''' </summary>
-    Private Shared Sub ShowPersianDate(ByVal Value As Date?, ByVal Day As TextBox, ByVal Month As DropDownList, ByVal Year As TextBox)
-        Dim Persian As New PersianCalendar()
-        If Value.HasValue Then
-            Day.Text = Persian.GetDayOfMonth(Value.Value)
-            Month.SelectedValue = Persian.GetMonth(Value.Value)
-            Year.Text = Persian.GetYear(Value.Value)
-        Else
-            Day.Text = ""
-            Month.SelectedIndex = 0
-            Year.Text = ""
-        End If
     End Sub
 
 #End Region

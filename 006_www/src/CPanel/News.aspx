@@ -482,7 +482,6 @@
             <asp:GridView ID="GridViewNewsArchive0" runat="server" AutoGenerateColumns="false">
                 <Columns>
                     <asp:BoundField DataField="Title" HeaderText="تیتر" />
-                    <asp:TemplateField HeaderText="گروه"><ItemTemplate><%# ParentName(Eval("ContentCategoryID")) %></ItemTemplate></asp:TemplateField>
                     <asp:TemplateField HeaderText="وضعیت"><ItemTemplate><asp:LinkButton ID="LinkButtonStatus" runat="server" CommandName="StatusNews" CommandArgument='<%# Eval("ContentID") %>' CausesValidation="false"><asp:Image ID="ImageStatus" runat="server" ImageUrl='<%# CategoryStatus((bool)Eval("Status")) %>' AlternateText="وضعیت" /></asp:LinkButton></ItemTemplate></asp:TemplateField>
                     <asp:TemplateField HeaderText="بایگانی"><ItemTemplate><asp:LinkButton ID="LinkButtonArchive" runat="server" CommandName="ArchiveNews" CommandArgument='<%# Eval("ContentID") %>' CausesValidation="false"><asp:Image ID="ImageArchive" runat="server" ImageUrl='<%# IsArchive((long)Eval("ContentID")) %>' AlternateText="بایگانی" /></asp:LinkButton></ItemTemplate></asp:TemplateField>
                     <asp:TemplateField><ItemTemplate><asp:LinkButton ID="LinkButtonDelete" runat="server" CommandName="DeleteNews" CommandArgument='<%# Eval("ContentID") %>' CausesValidation="false" Text="حذف" OnClientClick="return confirm('حذف شود؟');" /></ItemTemplate></asp:TemplateField>
