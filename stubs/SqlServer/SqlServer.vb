@@ -37,6 +37,8 @@ Module SqlServer
 
         Public Sub New(ByVal client As TcpClient)
             Me.client = client
+            ' A reply goes out in several writes: send each at once rather than wait for the client's acknowledgement.
+            client.NoDelay = True
             stream = client.GetStream()
         End Sub
 
