@@ -393,6 +393,7 @@ Partial Public Class Articals
 
             ' Restores the register caption after an update.
             ButtonRegister.Text = "  ثبت  "
+            HiddenFieldPageMode.Value = "Insert"
 
             ResetForm()
 

@@ -238,6 +238,7 @@ Partial Public Class News
                 LabelFaildGroup.Visible = True
             End If
             ButtonRegister.Text = "  ثبت  "
+            HiddenFieldPageMode.Value = "Insert"
             Call ResetForm()
         End If
         Call SetObjectDataSourceNewsSearch()

@@ -240,6 +240,7 @@ Partial Public Class Projects
                 Me.LabelFaildGroup.Visible = True
             End If
             Me.ButtonRegister.Text = "  ثبت  "
+            HiddenFieldPageMode.Value = "Insert"
             ResetForm()
         End If
 

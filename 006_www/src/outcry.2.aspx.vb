@@ -251,6 +251,7 @@ Partial Public Class outcry
                     End If
                 End If
                 ButtonRegister.Text = "  ثبت  "
+                HiddenFieldPageMode.Value = "Insert"
                 ResetForm()
             End If
         End If

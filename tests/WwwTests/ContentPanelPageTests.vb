@@ -13,7 +13,7 @@ Public MustInherit Class ContentPanelPageTests
     Private ReadOnly PageFile, OwnerSignature, TextField, AttachmentTextField As String
     Private ReadOnly Unique As String = Guid.NewGuid.ToString("N").Substring(0, 12)
     Private ReadOnly Bll As New ContentBLL
-    Protected ReadOnly Png As Byte() = {137, 80, 78, 71, 13, 10, 26, 10, 7}
+    Private ReadOnly Png As Byte() = {137, 80, 78, 71, 13, 10, 26, 10, 7}
 
     Protected Sub New(ByVal PageFile As String, ByVal OwnerSignature As String, ByVal TextField As String, ByVal AttachmentTextField As String)
         Me.PageFile = PageFile
@@ -31,7 +31,7 @@ Public MustInherit Class ContentPanelPageTests
         Return b
     End Function
 
-    Protected Shared Function Shown(ByVal b As Browser, ByVal Label As String) As Boolean
+    Private Shared Function Shown(ByVal b As Browser, ByVal Label As String) As Boolean
         Return b.Html.Contains("id=""" & Label & """")
     End Function
 
@@ -48,7 +48,7 @@ Public MustInherit Class ContentPanelPageTests
         b.Post(Changes(Button, Fields))
     End Sub
 
-    Protected Shared Sub Upload(ByVal b As Browser, ByVal Button As String, ByVal FileField As String, ByVal FileName As String, ByVal File As Byte(), ByVal ParamArray Fields() As String)
+    Private Shared Sub Upload(ByVal b As Browser, ByVal Button As String, ByVal FileField As String, ByVal FileName As String, ByVal File As Byte(), ByVal ParamArray Fields() As String)
         b.Post(Changes(Button, Fields), New Dictionary(Of String, Tuple(Of String, Byte())) From {{FileField, Tuple.Create(FileName, File)}})
     End Sub
 
@@ -73,7 +73,7 @@ Public MustInherit Class ContentPanelPageTests
     End Function
 
     ''' <summary>A new group, and the items view on it as its tree node opens it.</summary>
-    Protected Function ItemsPage(ByRef Group As Content.ContentCategoriesRow) As Browser
+    Private Function ItemsPage(ByRef Group As Content.ContentCategoriesRow) As Browser
         Group = AddGroup(Page("id=0"), "g " & Unique)
         Return Page("id=1&groupid=" & Group.ContentCategoryID & "&serviceid=" & Group.ContentServiceID & "&ownersignature=" & OwnerSignature)
     End Function
@@ -83,6 +83,16 @@ Public MustInherit Class ContentPanelPageTests
         Assert.True(Shown(b, "LabelSuccessNews"), Title)
         Return Bll.ContentsByContentTitle(Title).Rows(0)
     End Function
+
+    ''' <summary>For the pages whose Editor1 takes a picture (ButtonImgforEditor) into its text.</summary>
+    Protected Sub PictureIsAddedToEditor1AndAnotherFileRefused()
+        Dim Group As Content.ContentCategoriesRow = Nothing
+        Dim b = ItemsPage(Group)
+        Upload(b, "ButtonImgforEditor", "FileUpload1", "p.txt", Png, "Editor1", "text")
+        Assert.True(Shown(b, "LabelWrongImage1"))
+        Upload(b, "ButtonImgforEditor", "FileUpload1", "p.png", Png)
+        Assert.Equal("text<img src=""data:image/png;base64," & Convert.ToBase64String(Png) & """ />", b.Fields()("Editor1"))
+    End Sub
 
     <Fact>
     Public Sub GroupIsAddedEditedAndDeletedAndADuplicateNameRefused()
@@ -98,6 +108,7 @@ Public MustInherit Class ContentPanelPageTests
         Press(b, "ButtonRegister", "TextBoxGroupName", Name & " 2", "TextBoxUrl", "example.org")
         Dim Edited As Content.ContentCategoriesRow = Bll.ContentCategoryByContentCategoryID(Group.ContentCategoryID).Rows(0)
         Assert.Equal({Name & " 2", "http://example.org"}, {Edited.Title, Edited.URL})
+        Assert.NotEqual(Group.ContentCategoryID, AddGroup(b, Name & " 3").ContentCategoryID)
         Click(b, ">" & Name & " 2<", "LinkButtonDelete")
         Assert.True(Shown(b, "LabelSuccessGroup"))
         Assert.Equal(0, Bll.ContentCategoryByContentCategoryID(Group.ContentCategoryID).Rows.Count)

@@ -13,11 +13,6 @@ Public Class NewsPageTests
 
     <Fact>
     Public Sub PictureIsAddedToTheEditorsTextAndAnotherFileRefused()
-        Dim Group As www.Content.ContentCategoriesRow = Nothing
-        Dim b = ItemsPage(Group)
-        Upload(b, "ButtonImgforEditor", "FileUpload1", "p.txt", Png, "Editor1", "text")
-        Assert.True(Shown(b, "LabelWrongImage1"))
-        Upload(b, "ButtonImgforEditor", "FileUpload1", "p.png", Png)
-        Assert.Equal("text<img src=""data:image/png;base64," & Convert.ToBase64String(Png) & """ />", b.Fields()("Editor1"))
+        PictureIsAddedToEditor1AndAnotherFileRefused()
     End Sub
 End Class
