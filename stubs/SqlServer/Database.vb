@@ -33,6 +33,10 @@ Public Class Database
         Dim isNew = Not File.Exists(dataFile)
         connection = New SqliteConnection("Data Source=" & dataFile)
         connection.Open()
+        ' The schema's foreign keys hold, with their ON DELETE CASCADE, as under SQL Server.
+        Using pragma As New SqliteCommand("PRAGMA foreign_keys = ON", connection)
+            pragma.ExecuteNonQuery()
+        End Using
         If Not isNew Then Return
         For Each batch In Regex.Split(File.ReadAllText(schemaFile), "^\s*GO\s*$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
             If batch.Trim = "" Then Continue For

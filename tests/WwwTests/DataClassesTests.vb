@@ -79,7 +79,7 @@ Public Class DataClassesTests
     <Fact>
     Public Sub AttachmentFileIsStoredThroughContentBLLAndReadBack()
         Dim Bll As New ContentBLL
-        Dim ContentID = UnusedID()
+        Dim ContentID = TestData.NewItem(Unique)
         Dim File As Byte() = {1, 2, 3, 0, 250}
         Assert.Equal(1, Bll.AddNewFileAttachmentDataBaseMode("a" & Unique, "d", ContentID, 0, Nothing, 0, True, File, "application/pdf", True))
         Dim AttachmentID = CLng(Bll.ContentAttachmentsByContentID(ContentID).Rows(0)("ContentAttachmentID"))

@@ -55,6 +55,10 @@ Public Class DatabaseTests
         Assert.Equal(New Long() {ID}, Listed.Select(Function(r) r.ContentID).ToArray())
         ' '%' + @Title + '%'
         Assert.Equal(2, Bll.ContentsSearchByTitle(Unique).Rows.Count)
+
+        ' Its items go with a deleted group (the schema's ON DELETE CASCADE).
+        Assert.Equal(1, Bll.DeleteContentCategoryByContentCategoryID(CategoryID))
+        Assert.Equal(0, Bll.ContentsSearchByTitle(Unique).Rows.Count)
     End Sub
 
     <Fact>

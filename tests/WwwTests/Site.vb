@@ -166,3 +166,15 @@ Public Class Browser
         Return WebUtility.HtmlDecode(If(m.Groups(2).Success, m.Groups(2).Value, m.Groups(3).Value))
     End Function
 End Class
+
+''' <summary>Test data made through the site's own ContentBLL.</summary>
+Public Module TestData
+    ''' <summary>A new item in a new group of a new service, all named after Tag: its ContentID.</summary>
+    Public Function NewItem(ByVal Tag As String) As Long
+        Dim Bll As New www.ContentBLL
+        Bll.InsertNewService("s " & Tag, "o " & Tag, True, 0, Nothing)
+        Dim Services As www.Content.ContentServicesDataTable = Bll.ContentServiceByServiceTitle("s " & Tag)
+        Dim Group = Bll.InsertNewContentCategoryReturnScopeIdentity(Services(0).ContentServiceID, Nothing, "g " & Tag, Nothing, 0, True, 0, Nothing)
+        Return Bll.InsertNewContentReturnScopeIdentity(Group, "item " & Tag, "", Date.Now, Date.Now, Nothing, 0, 0, Nothing, False, True)
+    End Function
+End Module

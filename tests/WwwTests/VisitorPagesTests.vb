@@ -9,7 +9,7 @@ Public Class VisitorPagesTests
 
     ''' <summary>A new item of its own to comment on.</summary>
     Private Function NewItem() As Long
-        Dim id = New www.ContentBLL().InsertNewContentReturnScopeIdentity(1, "item " & tag, "", Date.Now, Date.Now, Nothing, 0, 0, Nothing, False, True)
+        Dim id = TestData.NewItem(tag)
         Assert.True(id > 999, "item not created: " & id)
         Return id
     End Function

@@ -1,6 +1,7 @@
 -- GARREBEX: the site's SQL Server database. Columns, types and keys follow the typed DataSets
 -- (Content, VALVITIX, LinksDAL) and the table adapters' SQL. Every identity starts at 1000:
--- ContentBLL counts a new ID above 999 as success.
+-- ContentBLL counts a new ID above 999 as success. An item goes with its group, an attachment with
+-- its item and a file with its attachment (the DataSet's relations), as the pages delete only the parent.
 
 CREATE TABLE [dbo].[GARREBEX_ContentServices] (
     [ContentServiceID] bigint IDENTITY(1000,1) NOT NULL PRIMARY KEY,
@@ -37,7 +38,8 @@ CREATE TABLE [dbo].[GARREBEX_Contents] (
     [VisitCounter] bigint NULL,
     [UserID] bigint NULL,
     [Archived] bit NULL,
-    [Status] bit NULL
+    [Status] bit NULL,
+    CONSTRAINT [FK_GARREBEX_Contents_GARREBEX_ContentCategories] FOREIGN KEY ([ContentCategoryID]) REFERENCES [dbo].[GARREBEX_ContentCategories] ([ContentCategoryID]) ON DELETE CASCADE
 )
 GO
 
@@ -51,7 +53,8 @@ CREATE TABLE [dbo].[GARREBEX_ContentAttachments] (
     [VisitCounter] bigint NULL,
     [UserID] bigint NULL,
     [CustomOrder] smallint NULL,
-    [Status] bit NULL
+    [Status] bit NULL,
+    CONSTRAINT [FK_GARREBEX_ContentAttachments_GARREBEX_Contents] FOREIGN KEY ([ContentID]) REFERENCES [dbo].[GARREBEX_Contents] ([ContentID]) ON DELETE CASCADE
 )
 GO
 
@@ -60,7 +63,8 @@ CREATE TABLE [dbo].[GARREBEX_Files] (
     [FileID] bigint IDENTITY(1000,1) NOT NULL PRIMARY KEY,
     [ContentAttachmentID] bigint NULL,
     [FileContent] varbinary(max) NULL,
-    [FileFormat] nvarchar(50) NULL
+    [FileFormat] nvarchar(50) NULL,
+    CONSTRAINT [FK_GARREBEX_Files_GARREBEX_ContentAttachments] FOREIGN KEY ([ContentAttachmentID]) REFERENCES [dbo].[GARREBEX_ContentAttachments] ([ContentAttachmentID]) ON DELETE CASCADE
 )
 GO
 
