@@ -133,6 +133,10 @@ Partial Public Class Articals
     ''' below also treat a missing id as 0, so the group view is the default.
     ''' </summary>
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim Blla As New ContentBLL
+        If Blla.CountContentServicesByOwnerSignature(Request.QueryString("ownersignature")) = 1 Then
+            Blla.InsertNewService("سرویس مقالات فارسی", "articals", 1, 0, Session("UserID"))
+        End If
         Dim P As Integer = CInt(Request.QueryString("id"))
         Select Case P
 
@@ -270,12 +274,6 @@ Partial Public Class Articals
 
         End If
 
-        Dim Blla As New ContentBLL
-
-        If Blla.CountContentServicesByOwnerSignature(Request.QueryString("ownersignature")) = 1 Then
-            Blla.InsertNewService("سرویس مقالات فارسی", "articals", 1, 0, Session("UserID"))
-
-        End If
 
         ' With a serviceid, the label shows that service's title. Without one, the service is
         ' found through the category selected in the news group dropdown.

@@ -88,6 +88,10 @@ Partial Public Class News
 
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim bll As New ContentBLL()
+        If bll.CountContentServicesByOwnerSignature(Request.QueryString("ownersignature")) = 1 Then
+            bll.InsertNewService("سرویس خبری فارسی", "news", True, 0, Session("UserID"))
+        End If
         Dim PageID As Integer = Request.QueryString("id")
         If PageID = 4 Then
             Call SellectAllButtons()
@@ -165,12 +169,6 @@ Partial Public Class News
         End If
 
 
-        Dim bll As New ContentBLL()
-        If bll.CountContentServicesByOwnerSignature(Request.QueryString("ownersignature")) = 1 Then
-            bll.InsertNewService("سرویس خبری فارسی", "news", True, 0, Session("UserID"))
-
-
-        End If
 
 
         If MultiViewContentGroup.ActiveViewIndex = 1 And Not String.IsNullOrEmpty(Request.QueryString("serviceid")) Then

@@ -87,6 +87,10 @@ Partial Public Class Projects
 
     End Sub
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim ContentBLL As New ContentBLL
+        If (ContentBLL.CountContentServicesByOwnerSignature(Request.QueryString("ownersignature")) = 1) Then
+            ContentBLL.InsertNewService("سرویس پروژه های فارسی", "projects", True, 0, Session("UserID"))
+        End If
         Dim Mode As Integer = CInt(Request.QueryString("id"))
 
         If Mode = 4 Then
@@ -163,10 +167,6 @@ Partial Public Class Projects
 
 
 
-        Dim ContentBLL As New ContentBLL
-        If (ContentBLL.CountContentServicesByOwnerSignature(Request.QueryString("ownersignature")) = 1) Then
-            ContentBLL.InsertNewService("سرویس پروژه های فارسی", "projects", True, 0, Session("UserID"))
-        End If
         If MultiViewContentGroup.ActiveViewIndex = 1 And Not (String.IsNullOrEmpty(Request.QueryString("serviceid"))) Then
             Dim ContentBLLX As New ContentBLL
             Dim ContentServicesDataTable As Content.ContentServicesDataTable = ContentBLLX.ContentServiceByContentServiceID(Request.QueryString("serviceid"))

@@ -86,6 +86,10 @@ Partial Public Class outcry
     End Sub
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim contentbll As New ContentBLL
+        If contentbll.CountContentServicesByOwnerSignature(Request.QueryString("ownersignature")) = 1 Then
+            contentbll.InsertNewService("سرویس مزایده و مناقصه فارسی", "tender", True, 0, Session("UserID"))
+        End If
         Dim Temp As Integer = Request.QueryString("id")
         If Temp = 4 Then
             SellectAllButtons()
@@ -163,10 +167,6 @@ Partial Public Class outcry
         Else
             DropDownListServices.SelectedItem.Selected = False
             DropDownListServices.Items.FindByValue(Request.QueryString("treeclick")).Selected = True
-        End If
-        Dim contentbll As New ContentBLL
-        If contentbll.CountContentServicesByOwnerSignature(Request.QueryString("ownersignature")) = 1 Then
-            contentbll.InsertNewService("سرویس مزایده و مناقصه فارسی", "tender", True, 0, Session("UserID"))
         End If
         If MultiViewContentGroup.ActiveViewIndex = 1 And Not String.IsNullOrEmpty(Request.QueryString("serviceid")) Then
             Dim service As New ContentBLL

@@ -22,11 +22,10 @@ Public MustInherit Class ContentPanelPageTests
         Me.AttachmentTextField = AttachmentTextField
     End Sub
 
-    ''' <summary>The start page, then the content page's view; the page makes its service on the first visit.</summary>
+    ''' <summary>The start page, then the content page's view.</summary>
     Private Function Page(ByVal Query As String) As Browser
         Dim b As New Browser
         b.Open("")
-        b.Open("CPanel/" & PageFile & "?id=0")
         b.Open("CPanel/" & PageFile & "?" & Query)
         Return b
     End Function
@@ -92,6 +91,19 @@ Public MustInherit Class ContentPanelPageTests
         Assert.True(Shown(b, "LabelWrongImage1"))
         Upload(b, "ButtonImgforEditor", "FileUpload1", "p.png", Png)
         Assert.Equal("text<img src=""data:image/png;base64," & Convert.ToBase64String(Png) & """ />", b.Fields()("Editor1"))
+    End Sub
+
+    <Fact>
+    Public Sub FirstVisitWithoutTheServiceListsItAndRegistersAGroup()
+        For Each Service As Content.ContentServicesRow In Bll.ContentServicesByServiceOwnerSignature(OwnerSignature).Rows
+            Bll.DeleteContentCategoryByContentServiceID(Service.ContentServiceID)
+            Bll.DeleteContentServiceByContentServiceID(Service.ContentServiceID)
+        Next
+        Dim b = Page("id=0")
+        Dim Made As Content.ContentServicesRow = Bll.ContentServicesByServiceOwnerSignature(OwnerSignature).Rows(0)
+        Assert.Equal(Made.ContentServiceID.ToString, b.Fields()("DropDownListServices"))
+        Assert.Equal(Made.ContentServiceID, AddGroup(b, "g " & Unique).ContentServiceID)
+        Assert.True(Shown(b, "LabelSuccessGroup"))
     End Sub
 
     <Fact>
