@@ -11,6 +11,9 @@ Public Class SiteFixture
     Private ReadOnly started As Process
 
     Public Sub New()
+        ' Mono's web requests leave a timer of this idle time per connection use; with the default
+        ' (100 s) thousands wait when xunit unloads the test domain, and the unload can then hang.
+        ServicePointManager.MaxServicePointIdleTime = 1000
         If Answers() Then Return
         Dim root = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
         Dim info As New ProcessStartInfo("bash", Path.Combine(root, "start.sh")) With {.UseShellExecute = False}
