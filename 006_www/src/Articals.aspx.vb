@@ -288,12 +288,12 @@ Partial Public Class Articals
             Dim servicetitle As String = row.Title
             Label1.Text = servicetitle
 
-        ElseIf MultiViewContentGroup.ActiveViewIndex = 1 Then
+        ElseIf MultiViewContentGroup.ActiveViewIndex = 1 And Not String.IsNullOrEmpty(DropDownListNewsGroup.SelectedValue) Then
 
 
             Dim BLL4 As New ContentBLL
 
-            ' This needs a selected group. An empty SelectedValue makes CLng throw.
+            ' This needs a selected group. An empty SelectedValue skips this branch.
             Dim Cc As Content.ContentCategoriesDataTable = BLL4.ContentCategoryByContentCategoryID(CLng(DropDownListNewsGroup.SelectedValue))
             Dim row1 As Content.ContentCategoriesRow = Cc.Rows.Item(0)
 
