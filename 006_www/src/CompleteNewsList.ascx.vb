@@ -108,7 +108,7 @@ Public Class CompleteNewsList
     End Function
     Public Function Hr() As String
         ' Builds a rule tag, e.g. LineCSS "sep" gives "<hr Class='sep'/>".
-        Dim x As String = "<hr Class='" & HiddenFieldLineCSS.Value & "'/>"
+        Dim x As String = "<hr Class='" & Server.HtmlEncode(HiddenFieldLineCSS.Value) & "'/>"
         Return x
     End Function
     Public Function ImageCSS2() As String
