@@ -157,7 +157,7 @@ Public Class ContentBLL
     Public Function ContentServicesByContentServiceTitleANDOwnersignature(ByVal Title As String, ByVal Ownersignature As String, ByVal Status As Boolean) As DataTable
         Try
             Dim AAdapter As New ContentTableAdapters.ContentServicesTableAdapter
-            Dim DTable As DataTable = AAdapter.RetriveContentServicesByContentServiceTitleANDOwnersigature(Ownersignature, ThumbWidth, Status)
+            Dim DTable As DataTable = AAdapter.RetriveContentServicesByContentServiceTitleANDOwnersigature(Ownersignature, Title, Status)
             Return DTable
         Catch ex As Exception
             Return Nothing
@@ -1321,8 +1321,7 @@ Public Class ContentBLL
 
     End Function
     Public Function UpdateFile(ByVal ContentAttachmentID As Long, ByVal FileContent As Byte(), ByVal FileFormat As String) As Integer
-        ' The Catch block returns nothing, so on an exception the function ends with 0, the
-        ' Integer default. A result of 0 occurs only in that case.
+        ' On an exception the function returns -1000, like the other write methods.
         Try
             Dim AAdapter As New ContentTableAdapters.FilesTableAdapter
             ' Files rows are matched by ContentAttachmentID, the same key RegisterNewFile writes.
@@ -1332,6 +1331,7 @@ Public Class ContentBLL
                 Return -1
             End If
         Catch ex As Exception
+            Return -1000
         End Try
 
     End Function
