@@ -317,9 +317,9 @@ Public Class Links
         Do While I < Data.Rows.Count
             Dim sod As LinksDAL.LinkCategoriesRow = Data.Rows(I)
 
-            ' A category cannot be offered as its own parent or as the parent of its direct
-            ' children.
-            If sod.ParentID <> CategoryID And sod.LinkCategoryID <> CategoryID Then
+            ' A category cannot be offered as its own parent or as the parent of any of its
+            ' descendants.
+            If Not IsUnderCategory(Data, sod, CategoryID) And sod.LinkCategoryID <> CategoryID Then
                 Dim Item2 As New ListItem
                 Item2.Value = sod.LinkCategoryID
                 Item2.Text = sod.Title
@@ -328,6 +328,22 @@ Public Class Links
             I += 1
         Loop
     End Sub
+
+    Private Function IsUnderCategory(ByVal Data As LinksDAL.LinkCategoriesDataTable, ByVal sod As LinksDAL.LinkCategoriesRow, ByVal CategoryID As Int64) As Boolean
+        Dim ParentID As Int64 = sod.ParentID
+        Dim Steps As Integer = 0
+        Do While ParentID <> 0 AndAlso Steps <= Data.Rows.Count
+            If ParentID = CategoryID Then Return True
+            Dim Found As LinksDAL.LinkCategoriesRow = Nothing
+            For Each Row As LinksDAL.LinkCategoriesRow In Data.Rows
+                If Row.LinkCategoryID = ParentID Then Found = Row
+            Next
+            If Found Is Nothing Then Return False
+            ParentID = Found.ParentID
+            Steps += 1
+        Loop
+        Return False
+    End Function
 
     Public Function LinksGroupName(ByVal CategoryID As Int64)
         'Find Category Name
@@ -419,10 +435,10 @@ Public Class Links
     Protected Sub DropDownListUrlServiceName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DropDownListUrlServiceName.SelectedIndexChanged
         DropDownListUrlGroup.Items.Clear()
         DropDownListUrlGroup.DataBind()
-        GridViewLinkCategories.DataBind()
-        If GridViewLinkCategories.Rows.Count > 0 Then
-            CategorySelectedMenu.Visible = True
-        Else : CategorySelectedMenu.Visible = False
+        LinksGrodView.DataBind()
+        If LinksGrodView.Rows.Count > 0 Then
+            LinkSelectedMenu.Visible = True
+        Else : LinkSelectedMenu.Visible = False
         End If
     End Sub
 
