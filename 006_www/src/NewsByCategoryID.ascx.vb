@@ -123,9 +123,9 @@ Public Class NewsByCategoryID
         ' The resource class is chosen by language, so "Content_" plus that value must name an
         ' existing global resource file.
         LiteralPageDirection.Text = CStr(GetGlobalResourceObject("Content_" & HiddenFieldlanguage.Value, "Diraction"))
-        ' This runs on every request, postbacks included, so the "newsid" query value replaces any
-        ' category ID the host page set; with no such key the field is left empty.
-        HiddenFieldNewsCategoryID.Value = Request.QueryString("newsid")
+        ' The "newsid" query value, where given, is the category to list; without it the category
+        ' ID the host page set stays.
+        If Request.QueryString("newsid") IsNot Nothing Then HiddenFieldNewsCategoryID.Value = Request.QueryString("newsid")
     End Sub
 
     Public Function Detail(ByVal Description As String) As Object
