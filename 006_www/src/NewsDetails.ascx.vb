@@ -92,8 +92,8 @@ Public Class NewsDetails
         Return HiddenFieldNewsBrifCSS.Value
     End Function
     Function Hr() As String
-        ' The line CSS value goes into the markup unencoded, inside single quotes.
-        Dim strg As String = "<hr Class='" & HiddenFieldLineCSS.Value & "'/>"
+        ' The line CSS value goes into the markup HTML-encoded, inside single quotes.
+        Dim strg As String = "<hr Class='" & Server.HtmlEncode(HiddenFieldLineCSS.Value) & "'/>"
         Return strg
     End Function
 
