@@ -187,16 +187,6 @@ Partial Public Class Projects
             Label1.Text = ServiceName8
 
         End If
-        If MultiViewContentGroup.ActiveViewIndex = 1 Then
-            Dim ContentBL As New ContentBLL
-            Dim ContentCategoriesDataTable As Content.ContentCategoriesDataTable = ContentBL.ContentCategoryByContentCategoryID(DropDownListNewsGroup.SelectedValue)
-
-            Dim ContentCategoriesRow As Content.ContentCategoriesRow = ContentCategoriesDataTable.Rows(0)
-            Dim ServicesDataTable As Content.ContentServicesDataTable = ContentBL.ContentServiceByContentServiceID(ContentCategoriesRow.ContentServiceID)
-            Dim ServicesRow As Content.ContentServicesRow = ServicesDataTable.Rows(0)
-            Label1.Text = ServicesRow.Title
-
-        End If
 
 
     End Sub
