@@ -68,8 +68,7 @@ Partial Public Class SingleImage
 
     Public Property ToolTipMod() As TooltipModex
         Get
-            ' No default is seeded for this field, so ToolTipMod must be set before the control
-            ' loads.
+            ' CInt fails on empty text, so Page_Load seeds 0 (SingleShow) before this is read.
             Return CInt(HiddenFieldToolTip.Value)
         End Get
         Set(ByVal value As TooltipModex)
@@ -142,6 +141,9 @@ Partial Public Class SingleImage
         ' failing in CInt.
         If String.IsNullOrEmpty(HiddenFieldTitlePossision.Value) Then
             HiddenFieldTitlePossision.Value = CInt(TitleMode.Top)
+        End If
+        If String.IsNullOrEmpty(HiddenFieldToolTip.Value) Then
+            HiddenFieldToolTip.Value = CInt(TooltipModex.SingleShow)
         End If
         ' In OnTheElements mode the description moves into the tooltips of both titles and the
         ' image, and the description label is hidden.
