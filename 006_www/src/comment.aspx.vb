@@ -19,7 +19,7 @@ Partial Public Class comment
     End Function
     Public Function GetDate(ByVal Datex As Date) As String
         Dim dateE As SunDate = Calendar.ConvertToPersian(Datex)
-        Return dateE.Weekday
+        Return dateE.Simple
     End Function
     Public Function PersianDate(ByVal d As Date) As String
         ' Delegates to GetDate, so both return the same text.
