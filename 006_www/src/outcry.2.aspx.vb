@@ -187,15 +187,6 @@ Partial Public Class outcry
             End If
         End If
 
-        If MultiViewContentGroup.ActiveViewIndex = 1 Then
-            Dim cat As New ContentBLL
-            Dim s As Content.ContentCategoriesDataTable = cat.ContentCategoryByContentCategoryID(DropDownListNewsGroup.SelectedValue)
-            Dim r As Content.ContentCategoriesRow = s.Rows(0)
-            Dim dtt As Content.ContentServicesDataTable = cat.ContentServiceByContentServiceID(r.ContentServiceID)
-            Dim roww As Content.ContentServicesRow = dtt.Rows(0)
-            Label1.Text = roww.Title
-        End If
-
     End Sub
 
     Protected Sub ButtonRegister_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonRegister.Click
