@@ -131,9 +131,9 @@ Partial Class ArticalsByCategoryID
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         LiteralPageDirection.Text = Me.GetGlobalResourceObject("Content_" & HiddenFieldlanguage.Value, "Diraction")
-        ' Runs on every load, postbacks included, so the articalsid query value replaces anything
-        ' set earlier through NewsCategoryID.
-        HiddenFieldNewsCategoryID.Value = Request.QueryString("articalsid")
+        ' The articalsid query value, where given, is the category to list; without it the value
+        ' set earlier through NewsCategoryID stays.
+        If Request.QueryString("articalsid") IsNot Nothing Then HiddenFieldNewsCategoryID.Value = Request.QueryString("articalsid")
     End Sub
 
     ''' <summary>
