@@ -187,14 +187,6 @@ Partial Public Class News
             Dim S As String = drowi.Title
             Label1.Text = S
         End If
-        If MultiViewContentGroup.ActiveViewIndex = 1 Then
-            Dim bll1 As New ContentBLL()
-            Dim datas As Content.ContentCategoriesDataTable = bll1.ContentCategoryByContentCategoryID(DropDownListNewsGroup.SelectedValue)
-            Dim drowa As Content.ContentCategoriesRow = datas.Rows(0)
-            Dim dtabl As Content.ContentServicesDataTable = bll1.ContentServiceByContentServiceID(drowa.ContentServiceID)
-            Dim drowi As Content.ContentServicesRow = dtabl.Rows(0)
-            Label1.Text = drowi.Title
-        End If
 
     End Sub
 
