@@ -177,7 +177,7 @@ Partial Public Class News
             Dim drow As Content.ContentServicesRow = dat.Rows(0)
             Dim sti As String = drow.Title
             Label1.Text = sti
-        ElseIf MultiViewContentGroup.ActiveViewIndex = 1 Then
+        ElseIf MultiViewContentGroup.ActiveViewIndex = 1 And Not String.IsNullOrEmpty(DropDownListNewsGroup.SelectedValue) Then
             Dim bl As New ContentBLL()
             Dim datas As Content.ContentCategoriesDataTable = bl.ContentCategoryByContentCategoryID(DropDownListNewsGroup.SelectedValue)
             Dim drowa As Content.ContentCategoriesRow = datas.Rows(0)

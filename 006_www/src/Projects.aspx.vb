@@ -174,7 +174,7 @@ Partial Public Class Projects
             Dim ServiceName As String = ContentServicesRow.Title
             Label1.Text = ServiceName
 
-        ElseIf MultiViewContentGroup.ActiveViewIndex = 1 Then
+        ElseIf MultiViewContentGroup.ActiveViewIndex = 1 And Not String.IsNullOrEmpty(DropDownListNewsGroup.SelectedValue) Then
             Dim ContentBLL8 As New ContentBLL
             Dim ContentCategoriesDataTable8 As Content.ContentCategoriesDataTable = ContentBLL8.ContentCategoryByContentCategoryID(DropDownListNewsGroup.SelectedValue)
 

@@ -175,7 +175,7 @@ Partial Public Class outcry
             Dim ser As String = row.Title
             Label1.Text = ser
         Else
-            If MultiViewContentGroup.ActiveViewIndex = 1 Then
+            If MultiViewContentGroup.ActiveViewIndex = 1 And Not String.IsNullOrEmpty(DropDownListNewsGroup.SelectedValue) Then
                 Dim cat As New ContentBLL
                 Dim s As Content.ContentCategoriesDataTable = cat.ContentCategoryByContentCategoryID(DropDownListNewsGroup.SelectedValue)
                 Dim r As Content.ContentCategoriesRow = s.Rows(0)
