@@ -86,7 +86,7 @@ Public Class ArticalDetails
 
     Function Hr() As String
 
-        Dim a As String = "<hr Class='" & HiddenFieldLineCSS.Value & "'/>"
+        Dim a As String = "<hr Class='" & Server.HtmlEncode(HiddenFieldLineCSS.Value) & "'/>"
         Return a
     End Function
 

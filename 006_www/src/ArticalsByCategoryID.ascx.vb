@@ -122,7 +122,7 @@ Partial Class ArticalsByCategoryID
         Return HiddenFieldNewsBrifCSS.Value
     End Function
     Public Function Hr() As String
-        Dim str As String = "<hr Class='" & HiddenFieldLineCSS.Value & "'/>"
+        Dim str As String = "<hr Class='" & Server.HtmlEncode(HiddenFieldLineCSS.Value) & "'/>"
         Return str
     End Function
     Public Function ImageCSS2() As String

@@ -112,7 +112,7 @@ Partial Class CompleteArticals
         Return HiddenFieldNewsBrifCSS.Value
     End Function
     Public Function Hr() As String
-        Dim str As String = "<hr Class='" & HiddenFieldLineCSS.Value & "'/>"
+        Dim str As String = "<hr Class='" & Server.HtmlEncode(HiddenFieldLineCSS.Value) & "'/>"
         Return str
     End Function
     Public Function ImageCSS2() As String

@@ -112,7 +112,7 @@ Public Class NewsByCategoryID
         Return HiddenFieldNewsBrifCSS.Value
     End Function
     Public Function Hr() As String
-        Dim spa As String = "<hr Class='" & HiddenFieldLineCSS.Value & "'/>"
+        Dim spa As String = "<hr Class='" & Server.HtmlEncode(HiddenFieldLineCSS.Value) & "'/>"
         Return spa
     End Function
     Function ImageCSS2() As String
