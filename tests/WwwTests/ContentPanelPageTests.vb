@@ -102,6 +102,7 @@ Public MustInherit Class ContentPanelPageTests
         Dim b = Page("id=0")
         Dim Made As Content.ContentServicesRow = Bll.ContentServicesByServiceOwnerSignature(OwnerSignature).Rows(0)
         Assert.Equal(Made.ContentServiceID.ToString, b.Fields()("DropDownListServices"))
+        Assert.Equal(200, Page("id=1").Status)
         Assert.Equal(Made.ContentServiceID, AddGroup(b, "g " & Unique).ContentServiceID)
         Assert.True(Shown(b, "LabelSuccessGroup"))
     End Sub
@@ -201,25 +202,25 @@ Public MustInherit Class ContentPanelPageTests
     Public Sub AttachmentIsAddedEditedMadeDefaultAndDeletedAndShownInTheDetails()
         Dim Group As Content.ContentCategoriesRow = Nothing
         Dim Item = AddItem(ItemsPage(Group), "t " & Unique, TextField, "detail " & Unique)
-        Dim b = Page("id=2&attachtoid=" & Item.ContentID)
+        Dim b = Page("id=2&attachtoid=" & Item.ContentID), Text = " text " & New String("x"c, 500)
         Assert.Contains(">t " & Unique & "<", b.Html)
         Press(b, "ButtonRegisterAttach", "TextBoxAttachmentTitle", "one")
         Assert.True(Shown(b, "LabelReqFile"))
         For Each Title In {"one", "two"}
-            Upload(b, "ButtonRegisterAttach", "FileUploadNewsAttachment", Title & ".png", Png, "TextBoxAttachmentTitle", Title, AttachmentTextField, Title & " text")
+            Upload(b, "ButtonRegisterAttach", "FileUploadNewsAttachment", Title & ".png", Png, "TextBoxAttachmentTitle", Title, AttachmentTextField, Title & Text)
             Assert.True(Shown(b, "LabelSuccessAttach"))
         Next
         Click(b, ">one<", "LinkButtonEdit")
-        Assert.Equal("one text", b.Fields()(AttachmentTextField))
+        Assert.Equal("one" & Text, b.Fields()(AttachmentTextField))
         Press(b, "ButtonRegisterAttach", "TextBoxAttachmentTitle", "one 2")
         Click(b, ">two<", "LinkButtonDefault")
         Click(b, ">one 2<", "LinkButtonDelete")
         Dim Left = Bll.ContentAttachmentsByContentID(Item.ContentID).Rows.Cast(Of Content.ContentAttachmentsRow).Single
-        Assert.Equal({"two", "two text", "True"}, {Left.Title, Left.Description, Left.IsDefault.ToString})
+        Assert.Equal({"two", "two" & Text, "True"}, {Left.Title, Left.Description, Left.IsDefault.ToString})
 
         b = Page("id=3&attachtoid=" & Item.ContentID)
         Assert.Contains("detail " & Unique, b.Html)
-        Assert.Contains(">two text<", b.Html)
+        Assert.Contains(">two" & Text & "<", b.Html)
         Click(b, ">two<", "LinkButtonDelete")
         Assert.True(Shown(b, "LabelSuccessNewsDetail"))
         Assert.Equal(0, Bll.ContentAttachmentsByContentID(Item.ContentID).Rows.Count)
