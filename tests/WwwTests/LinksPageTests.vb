@@ -88,8 +88,11 @@ Public Class LinksPageTests
         Assert.Contains("این نام گروه تکراری است", b.Html)
         Assert.Equal(1, Bll.LinkCategoriesByServiceID(ServiceID).Count)
 
+        Bll.AddNewLinkCategory(Group.LinkCategoryID, ServiceID, "c" & Unique, "", Nothing, 0, True)
+        Bll.AddNewLinkCategory(Bll.LinkCategoriesByServiceID(ServiceID).Single(Function(c) c.Title = "c" & Unique).LinkCategoryID, ServiceID, "d" & Unique, "", Nothing, 0, True)
         Click(b, Title, "LinkButtonEdit")
         Assert.Equal(Title, b.Fields()("TxtGroupName"))
+        Assert.DoesNotContain(">d" & Unique & "<", Regex.Match(b.Html, "<select name=""ListCatagoryName"".*?</select>", RegexOptions.Singleline).Value)
         Assert.Equal("3", b.Fields()("TxtCategoryCustomOrder"))
         b.Post(New Dictionary(Of String, String) From {{"TxtGroupName", Title & "e"}, {"BtnAction", "به روز رسانی"}})
         Assert.Equal(Title & "e", Bll.LinkCategoryByLinkCategoryID(Group.LinkCategoryID).Single().Title)
