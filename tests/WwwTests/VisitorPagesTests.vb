@@ -88,7 +88,7 @@ Public Class VisitorPagesTests
     Public Sub ApprovedCommentIsListedOnItsItem()
         Dim cid = NewItem()
         Dim ta As New www.VALVITIXTableAdapters.GARREBEX_ContentCommentsTableAdapter
-        ta.InsertNewComment(cid, "Reza", "", "", "approve me " & tag, Date.Now, False)
+        ta.InsertNewComment(cid, "Reza", "", "", "approve me " & tag, New Date(2024, 3, 20, 10, 0, 0), False)
         Dim b As New Browser
         b.Open("ac.aspx")
         Dim at = b.Html.IndexOf("approve me " & tag)
@@ -96,7 +96,7 @@ Public Class VisitorPagesTests
         b.PostBack(Regex.Match(b.Html.Substring(at), "__doPostBack\(&#39;(.*?)&#39;").Groups(1).Value)
         Assert.Equal(True, Row("SELECT Status FROM GARREBEX_ContentComments WHERE Text = @p", "approve me " & tag)(0))
         b.Open("comment.aspx?cid=" & cid)
-        Assert.Contains("نوشته شده توسط : Reza", b.Html)
+        Assert.Contains("نوشته شده توسط : Reza - 1403/01/01 10:0:0", b.Html)
         Assert.Contains("approve me " & tag, b.Html)
     End Sub
 
