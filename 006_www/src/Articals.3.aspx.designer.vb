@@ -1,4 +1,0 @@
-Partial Public Class Articals
-    Inherits Global.System.Web.UI.Page
-
-End Class

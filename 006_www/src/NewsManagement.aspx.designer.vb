@@ -1,4 +1,0 @@
-Partial Public Class News
-    Inherits System.Web.UI.Page
-
-End Class
