@@ -2,14 +2,14 @@ Imports System.Data.SqlClient
 Imports www
 
 ''' <summary>
-''' The data classes of issue 4 (FilesTableAdapter, the comment and contact adapters, LinksDAL and
+''' The data classes (FilesTableAdapter, the comment and contact adapters, LinksDAL and
 ''' LinksBLL), called in-process the way the pages call them, against the started SQL Server stand-in.
 ''' </summary>
 <Collection("site")>
 Public Class DataClassesTests
     Private ReadOnly Unique As String = Guid.NewGuid.ToString("N").Substring(0, 12)
 
-    ''' <summary>A content or group id that no other run uses (the tables have no foreign keys).</summary>
+    ''' <summary>A content or group id that no other run uses (the link and comment tables have no foreign keys).</summary>
     Private Shared Function UnusedID() As Long
         Return 900000000L + (Guid.NewGuid.GetHashCode() And &HFFFFFF)
     End Function
