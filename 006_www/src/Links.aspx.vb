@@ -329,19 +329,16 @@ Public Class Links
         Loop
     End Sub
 
+    ''' <summary>
+    ''' Walks up sod's parents within Data, in no more steps than Data has rows, so a cycle already stored ends too.
+    ''' </summary>
     Private Function IsUnderCategory(ByVal Data As LinksDAL.LinkCategoriesDataTable, ByVal sod As LinksDAL.LinkCategoriesRow, ByVal CategoryID As Int64) As Boolean
-        Dim ParentID As Int64 = sod.ParentID
-        Dim Steps As Integer = 0
-        Do While ParentID <> 0 AndAlso Steps <= Data.Rows.Count
-            If ParentID = CategoryID Then Return True
-            Dim Found As LinksDAL.LinkCategoriesRow = Nothing
-            For Each Row As LinksDAL.LinkCategoriesRow In Data.Rows
-                If Row.LinkCategoryID = ParentID Then Found = Row
-            Next
-            If Found Is Nothing Then Return False
-            ParentID = Found.ParentID
-            Steps += 1
-        Loop
+        Dim Row As LinksDAL.LinkCategoriesRow = sod
+        For Steps As Integer = 0 To Data.Count
+            If Row.ParentID = CategoryID Then Return True
+            Row = Data.FirstOrDefault(Function(r) r.LinkCategoryID = Row.ParentID)
+            If Row Is Nothing Then Return False
+        Next
         Return False
     End Function
 
