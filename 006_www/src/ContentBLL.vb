@@ -958,7 +958,7 @@ Public Class ContentBLL
             Return -1000
         End Try
     End Function
-    Public Function DeleteContentByContentServiceTitle(ByVal ContentServiceTitle As Long) As Integer
+    Public Function DeleteContentByContentServiceTitle(ByVal ContentServiceTitle As String) As Integer
         Try
             Dim AAdaAapter As New ContentTableAdapters.ContentsTableAdapter
             Dim RowEffected As Integer = AAdaAapter.RemoveContentsByContentServiceTitle(ContentServiceTitle)

@@ -62,6 +62,13 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub ItemsAreDeletedByTheirServiceTitle()
+        Dim ID = TestData.NewItem(Unique)
+        Assert.Equal(1, New ContentBLL().DeleteContentByContentServiceTitle("s " & Unique))
+        Assert.Equal(0, CType(New ContentBLL().ContentsByContentID(ID), Content.ContentsDataTable).Count)
+    End Sub
+
+    <Fact>
     Public Sub RefusedStatementIsAnExceptionTheCallerCatches()
         ' The adapter's own Insert sends the title unsized, so the database itself must refuse a
         ' title longer than the column's nvarchar(50), as SQL Server does (error 8152).
